@@ -4,6 +4,9 @@ Public Class N4Main
     Private searchEnd As Integer
     Private rangeFrq() As Integer
     Private rangeRank() As Integer
+    '予想した回 (予想時の検索終了回 + 1)
+    Private predictedTimes As Integer
+    Private ReadOnly random As New Random()
 
     Private Sub N4Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Text = My.Settings.Setting1
@@ -82,6 +85,80 @@ Public Class N4Main
             DataGridView9.Rows.Add(r, rankCount(r))
         Next
         ToolStripLabel5.Text = String.Format("第{0}回～第{1}回 {2}回", first, last, draws.Count)
+    End Sub
+
+    '予想(E): 検索範囲の Frq + 1 を重みに数字を選び、数字組と軸数字の条件に合う数字を選出数だけ作ります。
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim count As Integer
+        If Not Integer.TryParse(TextBox1.Text, count) OrElse count <= 0 Then
+            ToolStripLabel5.Text = "選出数: 1 以上の整数を入力してください"
+            Return
+        End If
+        If rangeFrq Is Nothing Then
+            ToolStripLabel5.Text = "予想の前に検索してください"
+            Return
+        End If
+        Dim axis As Integer = Array.FindIndex({RadioButton9, RadioButton10, RadioButton11, RadioButton12, RadioButton13, RadioButton14, RadioButton15, RadioButton16, RadioButton17, RadioButton18}, Function(b) b.Checked)
+        Dim numbers As New List(Of String)
+        For tries As Integer = 1 To count * 1000
+            Dim number As String = String.Concat(Enumerable.Range(0, 4).Select(Function(i) WeightedDigit()))
+            Dim kinds As Integer = number.Distinct().Count()
+            If numbers.Contains(number) OrElse (RadioButton1.Checked AndAlso kinds <> 4) OrElse (RadioButton2.Checked AndAlso kinds <> 3) OrElse (axis >= 0 AndAlso Not number.Contains(CStr(axis))) Then
+                Continue For
+            End If
+            numbers.Add(number)
+            If numbers.Count = count Then
+                Exit For
+            End If
+        Next
+
+        predictedTimes = searchEnd + 1
+        Dim last As String = Numbers4DataSet.numbers4.FindByTIMES(searchEnd).NUMBER
+        DataGridView6.Rows.Clear()
+        For Each number As String In numbers
+            Dim d() As Integer = number.Select(AddressOf Digit).ToArray()
+            Dim groupA As Integer = d.Count(Function(x) rangeRank(x) <= 5)
+            DataGridView6.Rows.Add("", d(0), d(1), d(2), d(3), d.Sum(), OddEven(d.Count(Function(x) x Mod 2 = 1)), Same(number), Pull(number, last), groupA & ":" & (4 - groupA), d.Sum(Function(x) rangeRank(x)))
+        Next
+        ToolStripLabel5.Text = String.Format("第{0}回 予想 {1}件", predictedTimes, numbers.Count)
+    End Sub
+
+    Private Function WeightedDigit() As Char
+        Dim r As Integer = random.Next(rangeFrq.Sum() + 10)
+        For d As Integer = 0 To 9
+            r -= rangeFrq(d) + 1
+            If r < 0 Then
+                Return CChar(CStr(d))
+            End If
+        Next
+        Return "9"c
+    End Function
+
+    '当選チェック(C): 予想した回の抽選数字と比べ、ST (並びも一致)、BX (並び違い)、× を付けます。
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If DataGridView6.Rows.Count = 0 Then
+            ToolStripLabel5.Text = "当選チェック: 予想がありません"
+            Return
+        End If
+        Dim draw As numbers4DataSet.numbers4Row = Numbers4DataSet.numbers4.FindByTIMES(predictedTimes)
+        If draw Is Nothing Then
+            ToolStripLabel5.Text = "当選チェック: 第" & predictedTimes & "回の抽選結果がありません"
+            Return
+        End If
+        Dim straight, box As Integer
+        For Each row As DataGridViewRow In DataGridView6.Rows
+            Dim number As String = String.Concat(Enumerable.Range(1, 4).Select(Function(i) row.Cells(i).Value))
+            If number = draw.NUMBER Then
+                row.Cells(0).Value = "ST"
+                straight += 1
+            ElseIf String.Concat(number.OrderBy(Function(c) c)) = String.Concat(draw.NUMBER.OrderBy(Function(c) c)) Then
+                row.Cells(0).Value = "BX"
+                box += 1
+            Else
+                row.Cells(0).Value = "×"
+            End If
+        Next
+        ToolStripLabel5.Text = String.Format("第{0}回 {1} ST {2}件 BX {3}件", predictedTimes, draw.NUMBER, straight, box)
     End Sub
 
     Private Shared Function Digit(ByVal c As Char) As Integer
