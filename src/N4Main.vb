@@ -17,9 +17,11 @@ Public Class N4Main
             ToolStripLabel5.Text = ex.Message
             Return
         End Try
-        If Numbers4DataSet.numbers4.Count > 0 Then
-            ToolStripTextBox3.Text = Numbers4DataSet.numbers4.Max(Function(r) r.TIMES).ToString()
+        If Numbers4DataSet.numbers4.Count = 0 Then
+            ToolStripLabel5.Text = "抽選結果がありません"
+            Return
         End If
+        ToolStripTextBox3.Text = Numbers4DataSet.numbers4.Max(Function(r) r.TIMES).ToString()
         Search()
     End Sub
 
@@ -160,6 +162,52 @@ Public Class N4Main
         Next
         ToolStripLabel5.Text = String.Format("第{0}回 {1} ST {2}件 BX {3}件", predictedTimes, draw.NUMBER, straight, box)
     End Sub
+
+    Private Sub 自動ダウンロードToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 自動ダウンロードToolStripMenuItem.Click
+        DownloadResults(My.Settings.URL)
+    End Sub
+
+    'url のページから抽選結果 (11 個の <td> を持つ <tr> がひとつの回) を読み、まだ無い回を追加して書き込みます。
+    Friend Sub DownloadResults(ByVal url As String)
+        Dim table As numbers4DataSet.numbers4DataTable = Numbers4DataSet.numbers4
+        Try
+            Dim page As String
+            Using client As New System.Net.WebClient()
+                client.Encoding = System.Text.Encoding.UTF8
+                page = client.DownloadString(url)
+            End Using
+            Dim added As Integer = 0
+            For Each tr As Match In Regex.Matches(page, "<tr[^>]*>(.*?)</tr>", RegexOptions.Singleline Or RegexOptions.IgnoreCase)
+                Dim cells() As String = (From td As Match In Regex.Matches(tr.Groups(1).Value, "<td[^>]*>(.*?)</td>", RegexOptions.Singleline Or RegexOptions.IgnoreCase)
+                                         Select Regex.Replace(td.Groups(1).Value, "<[^>]*>", "").Trim()).ToArray()
+                If cells.Length <> 11 OrElse table.FindByTIMES(CInt(DigitsOf(cells(0)))) IsNot Nothing Then
+                    Continue For
+                End If
+                Dim d() As Short = cells(2).Select(Function(c) CShort(Digit(c))).ToArray()
+                table.Addnumbers4Row(CInt(DigitsOf(cells(0))), Date.ParseExact(cells(1), "yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture), cells(2), d(0), d(1), d(2), d(3),
+                                     CShort(DigitsOf(cells(3))), CInt(DigitsOf(cells(4))), CShort(DigitsOf(cells(5))), CInt(DigitsOf(cells(6))),
+                                     CShort(DigitsOf(cells(7))), CInt(DigitsOf(cells(8))), CShort(DigitsOf(cells(9))), CInt(DigitsOf(cells(10))),
+                                     d.Sum(Function(x) x), CShort(d.Count(Function(x) x Mod 2 = 1)))
+                added += 1
+            Next
+            If added = 0 Then
+                ToolStripLabel5.Text = "新しい抽選結果はありません"
+                Return
+            End If
+            Numbers4TableAdapter.Update(table)
+            ToolStripTextBox3.Text = table.Max(Function(r) r.TIMES).ToString()
+            Search()
+            ToolStripLabel5.Text = added & "件追加"
+        Catch ex As Exception
+            table.RejectChanges()
+            ToolStripLabel5.Text = ex.Message
+        End Try
+    End Sub
+
+    '数字だけを残します (1,234口 -> 1234)。数字が無ければ 0。
+    Private Shared Function DigitsOf(ByVal text As String) As Double
+        Return Val(Regex.Replace(text, "\D", ""))
+    End Function
 
     Private Shared Function Digit(ByVal c As Char) As Integer
         Return AscW(c) - AscW("0"c)
