@@ -209,6 +209,24 @@ Public Class N4Main
         Return Val(Regex.Replace(text, "\D", ""))
     End Function
 
+    '設定: My.Settings を PropertyGrid で編集します。閉じたら選出数と検索期間を設定から取り直します。
+    Private Sub TSMIlatest_load_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMIlatest_load.Click
+        Using dialog As New Form With {.Text = TSMIlatest_load.Text, .Size = New Size(420, 480), .StartPosition = FormStartPosition.CenterParent}
+            dialog.Controls.Add(New PropertyGrid With {.Dock = DockStyle.Fill, .SelectedObject = My.Settings})
+            dialog.ShowDialog(Me)
+        End Using
+        TextBox1.Text = My.Settings.Setting1
+        ToolStripTextBox1.Text = My.Settings.Setting8
+    End Sub
+
+    Private Sub TSMI_END_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_END.Click
+        Me.Close()
+    End Sub
+
+    Private Sub バージョン情報ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem1.Click
+        MessageBox.Show(Me, "Version " & My.Application.Info.Version.ToString(), Me.Text)
+    End Sub
+
     Private Shared Function Digit(ByVal c As Char) As Integer
         Return AscW(c) - AscW("0"c)
     End Function
