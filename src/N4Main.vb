@@ -120,7 +120,7 @@ Public Class N4Main
         For Each number As String In numbers
             Dim d() As Integer = number.Select(AddressOf Digit).ToArray()
             Dim groupA As Integer = d.Count(Function(x) rangeRank(x) <= 5)
-            DataGridView6.Rows.Add("", d(0), d(1), d(2), d(3), d.Sum(), OddEven(d.Count(Function(x) x Mod 2 = 1)), Same(number), Pull(number, last), groupA & ":" & (4 - groupA), d.Sum(Function(x) rangeRank(x)))
+            DataGridView6.Rows.Add("", d(0), d(1), d(2), d(3), d.Sum(), OddEven(OddCount(number)), Same(number), Pull(number, last), groupA & ":" & (4 - groupA), d.Sum(Function(x) rangeRank(x)))
         Next
         ToolStripLabel5.Text = String.Format("第{0}回 予想 {1}件", predictedTimes, numbers.Count)
     End Sub
@@ -187,7 +187,7 @@ Public Class N4Main
                 table.Addnumbers4Row(CInt(DigitsOf(cells(0))), Date.ParseExact(cells(1), "yyyy/MM/dd", Globalization.CultureInfo.InvariantCulture), cells(2), d(0), d(1), d(2), d(3),
                                      CShort(DigitsOf(cells(3))), CInt(DigitsOf(cells(4))), CShort(DigitsOf(cells(5))), CInt(DigitsOf(cells(6))),
                                      CShort(DigitsOf(cells(7))), CInt(DigitsOf(cells(8))), CShort(DigitsOf(cells(9))), CInt(DigitsOf(cells(10))),
-                                     d.Sum(Function(x) x), CShort(d.Count(Function(x) x Mod 2 = 1)))
+                                     d.Sum(Function(x) x), CShort(OddCount(cells(2))))
                 added += 1
             Next
             If added = 0 Then
@@ -260,6 +260,11 @@ Public Class N4Main
     '引: number の異なる数字のうち other にも出ているものの数
     Private Shared Function Pull(ByVal number As String, ByVal other As String) As Integer
         Return number.Distinct().Count(Function(c) other.Contains(c))
+    End Function
+
+    '奇: 奇数の桁の数
+    Private Shared Function OddCount(ByVal number As String) As Integer
+        Return number.Count(Function(c) Digit(c) Mod 2 = 1)
     End Function
 
     Private Shared Function OddEven(ByVal odd As Integer) As String

@@ -21,30 +21,24 @@ Namespace numbers4DataSetTableAdapters
             If Me.ClearBeforeFill Then
                 dataTable.Clear()
             End If
-            Using connection As Global.System.Data.Common.DbConnection = Me.CreateConnection()
-                Return Me.CreateAdapter(connection, dataTable).Fill(dataTable)
+            Using adapter As Global.System.Data.Common.DbDataAdapter = Me.CreateAdapter(dataTable), connection As Global.System.Data.Common.DbConnection = adapter.SelectCommand.Connection
+                Return adapter.Fill(dataTable)
             End Using
         End Function
 
         '''<summary>追加された行を INSERT で書き込みます。</summary>
         Public Overridable Function Update(ByVal dataTable As numbers4DataSet.numbers4DataTable) As Integer
-            Using connection As Global.System.Data.Common.DbConnection = Me.CreateConnection()
-                Return Me.CreateAdapter(connection, dataTable).Update(dataTable)
+            Using adapter As Global.System.Data.Common.DbDataAdapter = Me.CreateAdapter(dataTable), connection As Global.System.Data.Common.DbConnection = adapter.SelectCommand.Connection
+                Return adapter.Update(dataTable)
             End Using
         End Function
 
-        Private factory As Global.System.Data.Common.DbProviderFactory
-
-        Private Function CreateConnection() As Global.System.Data.Common.DbConnection
+        Private Function CreateAdapter(ByVal dataTable As numbers4DataSet.numbers4DataTable) As Global.System.Data.Common.DbDataAdapter
             Dim setting As Global.System.Configuration.ConnectionStringSettings = Global.System.Configuration.ConfigurationManager.ConnectionStrings(ConnectionName)
-            Me.factory = Global.System.Data.Common.DbProviderFactories.GetFactory(setting.ProviderName)
-            Dim connection As Global.System.Data.Common.DbConnection = Me.factory.CreateConnection()
+            Dim factory As Global.System.Data.Common.DbProviderFactory = Global.System.Data.Common.DbProviderFactories.GetFactory(setting.ProviderName)
+            Dim connection As Global.System.Data.Common.DbConnection = factory.CreateConnection()
             connection.ConnectionString = setting.ConnectionString
-            Return connection
-        End Function
-
-        Private Function CreateAdapter(ByVal connection As Global.System.Data.Common.DbConnection, ByVal dataTable As numbers4DataSet.numbers4DataTable) As Global.System.Data.Common.DbDataAdapter
-            Dim adapter As Global.System.Data.Common.DbDataAdapter = Me.factory.CreateDataAdapter()
+            Dim adapter As Global.System.Data.Common.DbDataAdapter = factory.CreateDataAdapter()
             adapter.SelectCommand = connection.CreateCommand()
             adapter.SelectCommand.CommandText = "SELECT " & ColumnList & " FROM numbers4"
             adapter.InsertCommand = connection.CreateCommand()

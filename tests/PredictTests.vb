@@ -3,23 +3,13 @@ Public Class PredictTests
     'ranks over 1003-1005 (9012 1123 7777): 7 1 2 0 3 9 4 5 6 8
     Private Shared ReadOnly RangeRank() As Integer = {4, 2, 3, 5, 7, 8, 9, 1, 10, 6}
 
-    Private Shared Function Searched(ByVal last As String) As TELVELIX.N4Main
-        TestDb.Create("1234", "5567", "9012", "1123", "7777", "0457")
-        Dim form As New TELVELIX.N4Main
-        form.Show()
-        form.ToolStripTextBox3.Text = last
-        form.ToolStripTextBox1.Text = "3"
-        form.ToolStripButton1.PerformClick()
-        Return form
-    End Function
-
     Private Shared Function Numbers(ByVal form As TELVELIX.N4Main) As String()
         Return form.DataGridView6.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Concat(Enumerable.Range(1, 4).Select(Function(i) r.Cells(i).Value))).ToArray()
     End Function
 
     <Fact>
     Public Sub Predict_Single_WithAxis7_MakesDifferentNumbersThatKeepTheChoices()
-        Using form As TELVELIX.N4Main = Searched("1005")
+        Using form As TELVELIX.N4Main = SearchTests.Searched("1005", "3")
             form.TextBox1.Text = "5"
             form.RadioButton1.Checked = True
             form.RadioButton16.Checked = True
@@ -50,7 +40,7 @@ Public Class PredictTests
 
     <Fact>
     Public Sub Predict_WithAZeroCount_LeavesTheGridAndSaysWhy()
-        Using form As TELVELIX.N4Main = Searched("1005")
+        Using form As TELVELIX.N4Main = SearchTests.Searched("1005", "3")
             form.TextBox1.Text = "2"
             form.Button4.PerformClick()
             Dim before() As String = Numbers(form)
@@ -63,7 +53,7 @@ Public Class PredictTests
 
     <Fact>
     Public Sub WinCheck_MarksStraightBoxAndMiss_AgainstTheNextDraw()
-        Using form As TELVELIX.N4Main = Searched("1005")
+        Using form As TELVELIX.N4Main = SearchTests.Searched("1005", "3")
             form.TextBox1.Text = "3"
             form.Button4.PerformClick()
             Dim rows As DataGridViewRowCollection = form.DataGridView6.Rows
@@ -81,7 +71,7 @@ Public Class PredictTests
 
     <Fact>
     Public Sub WinCheck_AfterTheLatestDraw_MarksNothingAndSaysTheDrawIsMissing()
-        Using form As TELVELIX.N4Main = Searched("1006")
+        Using form As TELVELIX.N4Main = SearchTests.Searched("1006", "3")
             form.Button6.PerformClick()
             Assert.Contains("予想がありません", form.ToolStripLabel5.Text)
             form.TextBox1.Text = "3"

@@ -1,6 +1,7 @@
 Public Class SearchTests
 
-    Private Shared Function Searched(ByVal last As String, ByVal period As String) As TELVELIX.N4Main
+    ''' <summary>The window over six draws (1001-1006), searched on the given end and period.</summary>
+    Friend Shared Function Searched(ByVal last As String, ByVal period As String) As TELVELIX.N4Main
         TestDb.Create("1234", "5567", "9012", "1123", "7777", "0457")
         Dim form As New TELVELIX.N4Main
         form.Show()
