@@ -9,6 +9,9 @@ Public Class N4Main
     Private ReadOnly random As New Random()
 
     Private Sub N4Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'Mono は ToolStripTextBox をその時の文字の幅で並べるので、文字を入れる前に設計の幅を最小幅にします
+        ToolStripTextBox3.TextBox.MinimumSize = New Size(60, 0)
+        ToolStripTextBox1.TextBox.MinimumSize = New Size(50, 0)
         TextBox1.Text = My.Settings.Setting1
         ToolStripTextBox1.Text = My.Settings.Setting8
         Try

@@ -14,6 +14,7 @@ Public Class StartTests
             Assert.Equal(TELVELIX.My.MySettings.Default.Setting1, form.TextBox1.Text)
             Assert.Equal(TELVELIX.My.MySettings.Default.Setting8, form.ToolStripTextBox1.Text)
             Assert.Equal("1006", form.ToolStripTextBox3.Text)
+            Assert.Equal({60, 50}, {form.ToolStripTextBox3.Width, form.ToolStripTextBox1.Width})
             Dim period As Integer = CInt(form.ToolStripTextBox1.Text)
             Assert.Equal(String.Format("第{0}回～第1006回 6回", 1007 - period), form.ToolStripLabel5.Text)
             '抽選回, 数字, SUM, 奇:偶, 同番, 引張: newest first
