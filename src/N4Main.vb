@@ -104,7 +104,7 @@ Public Class N4Main
             Return
         End If
         Dim axis As Integer = Array.FindIndex({RadioButton9, RadioButton10, RadioButton11, RadioButton12, RadioButton13, RadioButton14, RadioButton15, RadioButton16, RadioButton17, RadioButton18}, Function(b) b.Checked)
-        Dim numbers As New List(Of String)
+        Dim numbers As New HashSet(Of String)
         For tries As Integer = 1 To count * 1000
             Dim number As String = String.Concat(Enumerable.Range(0, 4).Select(Function(i) WeightedDigit()))
             Dim kinds As Integer = number.Distinct().Count()

@@ -39,6 +39,20 @@ Public Class PredictTests
     End Sub
 
     <Fact>
+    Public Sub Predict_MoreThanThereAre_ShowsAllThatExistAfterTheTries_WithoutHanging()
+        Using form As TELVELIX.N4Main = SearchTests.Searched("1005", "3")
+            'シングル with 7: 4 * 9 * 8 * 7 = 2016 numbers, so 3000 wanted end after 3,000,000 tries
+            form.TextBox1.Text = "3000"
+            form.RadioButton1.Checked = True
+            form.RadioButton16.Checked = True
+            Dim watch As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+            form.Button4.PerformClick()
+            Assert.InRange(watch.Elapsed.TotalSeconds, 0, 20)
+            Assert.Equal("第1006回 予想 2016件", form.ToolStripLabel5.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Predict_WithAZeroCount_LeavesTheGridAndSaysWhy()
         Using form As TELVELIX.N4Main = SearchTests.Searched("1005", "3")
             form.TextBox1.Text = "2"
