@@ -127,7 +127,7 @@ Partial Class N4Main
         Me.TSMI_END = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel
-        Me.ToolStripTextBox2 = New System.Windows.Forms.ToolStripLabel
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripLabel3 = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripLabel4 = New System.Windows.Forms.ToolStripLabel
         Me.ToolStripTextBox3 = New System.Windows.Forms.ToolStripTextBox
@@ -607,7 +607,7 @@ Partial Class N4Main
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSplitButton2, Me.ToolStripSeparator8, Me.ToolStripLabel2, Me.ToolStripTextBox2, Me.ToolStripLabel3, Me.ToolStripLabel4, Me.ToolStripTextBox3, Me.ToolStripSeparator2, Me.ToolStripTextBox1, Me.ToolStripButton1, Me.ToolStripSeparator3, Me.ToolStripLabel5, Me.ToolStripSeparator1, Me.ToolStripSplitButton1})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSplitButton2, Me.ToolStripSeparator8, Me.ToolStripLabel2, Me.ToolStripLabel1, Me.ToolStripLabel3, Me.ToolStripLabel4, Me.ToolStripTextBox3, Me.ToolStripSeparator2, Me.ToolStripTextBox1, Me.ToolStripButton1, Me.ToolStripSeparator3, Me.ToolStripLabel5, Me.ToolStripSeparator1, Me.ToolStripSplitButton1})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(605, 25)
@@ -670,14 +670,14 @@ Partial Class N4Main
         Me.ToolStripLabel2.Size = New System.Drawing.Size(53, 22)
         Me.ToolStripLabel2.Text = "検索開始"
         '
-        'ToolStripTextBox2
+        'ToolStripLabel1
         '
-        Me.ToolStripTextBox2.BackColor = System.Drawing.Color.White
-        Me.ToolStripTextBox2.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
-        Me.ToolStripTextBox2.Size = New System.Drawing.Size(35, 22)
-        Me.ToolStripTextBox2.Text = "9999"
-        Me.ToolStripTextBox2.ToolTipText = "検索開始回数（自動）"
+        Me.ToolStripLabel1.BackColor = System.Drawing.Color.White
+        Me.ToolStripLabel1.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(35, 22)
+        Me.ToolStripLabel1.Text = "9999"
+        Me.ToolStripLabel1.ToolTipText = "検索開始回数（自動）"
         '
         'ToolStripLabel3
         '

@@ -50,7 +50,7 @@ Public Class N4Main
             Return
         End If
         Dim first As Integer = last - period + 1
-        ToolStripTextBox2.Text = first.ToString()
+        ToolStripLabel1.Text = first.ToString()
         Numbers4BindingSource.Filter = String.Format("TIMES >= {0} AND TIMES <= {1}", first, last)
         Numbers4BindingSource.Sort = "TIMES DESC"
         Dim draws As List(Of numbers4DataSet.numbers4Row) = (From view As DataRowView In Numbers4BindingSource Select CType(view.Row, numbers4DataSet.numbers4Row)).ToList()

@@ -16,7 +16,7 @@ Public Class SearchTests
         'range 1003-1005: 9012 1123 7777
         Using form As TELVELIX.N4Main = Searched("1005", "3")
             Assert.Equal("第1003回～第1005回 3回", form.ToolStripLabel5.Text)
-            Assert.Equal("1003", form.ToolStripTextBox2.Text)
+            Assert.Equal("1003", form.ToolStripLabel1.Text)
             Assert.Equal({"1005", "1004", "1003"}, form.DataGridView5.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
 
             'digit, Frq, Wht = Frq * 100 / 12
@@ -47,7 +47,7 @@ Public Class SearchTests
             Assert.Contains(reason, form.ToolStripLabel5.Text)
             Assert.Equal(6, form.DataGridView5.Rows.Count)
             Assert.Equal("1006", CStr(form.DataGridView8.Rows(0).Cells(0).Value))
-            Assert.Equal(CStr(1007 - CInt(TELVELIX.My.MySettings.Default.Setting8)), form.ToolStripTextBox2.Text)
+            Assert.Equal(CStr(1007 - CInt(TELVELIX.My.MySettings.Default.Setting8)), form.ToolStripLabel1.Text)
         End Using
     End Sub
 
