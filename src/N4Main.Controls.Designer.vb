@@ -49,7 +49,7 @@ Partial Class N4Main
     Friend WithEvents バージョン情報ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents TSMIlatest_load As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMI_SETTING As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 自動ダウンロードToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Column9 As System.Windows.Forms.DataGridViewTextBoxColumn

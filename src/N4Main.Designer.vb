@@ -122,7 +122,7 @@ Partial Class N4Main
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.自動ダウンロードToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
-        Me.TSMIlatest_load = New System.Windows.Forms.ToolStripMenuItem
+        Me.TSMI_SETTING = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
         Me.TSMI_END = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator
@@ -617,7 +617,7 @@ Partial Class N4Main
         'ToolStripSplitButton2
         '
         Me.ToolStripSplitButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripSplitButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripSeparator6, Me.TSMIlatest_load, Me.ToolStripSeparator5, Me.TSMI_END})
+        Me.ToolStripSplitButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripSeparator6, Me.TSMI_SETTING, Me.ToolStripSeparator5, Me.TSMI_END})
         Me.ToolStripSplitButton2.Image = CType(resources.GetObject("ToolStripSplitButton2.Image"), System.Drawing.Image)
         Me.ToolStripSplitButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripSplitButton2.Name = "ToolStripSplitButton2"
@@ -642,11 +642,11 @@ Partial Class N4Main
         Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
         Me.ToolStripSeparator6.Size = New System.Drawing.Size(115, 6)
         '
-        'TSMIlatest_load
+        'TSMI_SETTING
         '
-        Me.TSMIlatest_load.Name = "TSMIlatest_load"
-        Me.TSMIlatest_load.Size = New System.Drawing.Size(118, 22)
-        Me.TSMIlatest_load.Text = "設定"
+        Me.TSMI_SETTING.Name = "TSMI_SETTING"
+        Me.TSMI_SETTING.Size = New System.Drawing.Size(118, 22)
+        Me.TSMI_SETTING.Text = "設定"
         '
         'ToolStripSeparator5
         '

@@ -213,8 +213,8 @@ Public Class N4Main
     End Function
 
     '設定: My.Settings を PropertyGrid で編集します。閉じたら選出数と検索期間を設定から取り直します。
-    Private Sub TSMIlatest_load_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMIlatest_load.Click
-        Using dialog As New Form With {.Text = TSMIlatest_load.Text, .Size = New Size(420, 480), .StartPosition = FormStartPosition.CenterParent}
+    Private Sub TSMI_SETTING_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMI_SETTING.Click
+        Using dialog As New Form With {.Text = TSMI_SETTING.Text, .Size = New Size(420, 480), .StartPosition = FormStartPosition.CenterParent}
             dialog.Controls.Add(New PropertyGrid With {.Dock = DockStyle.Fill, .SelectedObject = My.Settings})
             dialog.ShowDialog(Me)
         End Using

@@ -34,7 +34,7 @@ Public Class MenuTests
         Try
             Using form As New TELVELIX.N4Main
                 form.Show()
-                ClickWithModal(form, form.TSMIlatest_load,
+                ClickWithModal(form, form.TSMI_SETTING,
                                Sub(dialog)
                                    Assert.Same(settings, dialog.Controls.OfType(Of PropertyGrid)().Single().SelectedObject)
                                    settings.Setting1 = "7"
