@@ -139,9 +139,9 @@ Partial Class N4Main
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripSplitButton1 = New System.Windows.Forms.ToolStripSplitButton
         Me.ヘルプToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.バージョン情報ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.サイトToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
-        Me.バージョン情報ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.バージョン情報ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DataGridView8 = New System.Windows.Forms.DataGridView
         Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -739,7 +739,7 @@ Partial Class N4Main
         'ToolStripSplitButton1
         '
         Me.ToolStripSplitButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ヘルプToolStripMenuItem, Me.バージョン情報ToolStripMenuItem, Me.ToolStripSeparator4, Me.バージョン情報ToolStripMenuItem1})
+        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ヘルプToolStripMenuItem, Me.サイトToolStripMenuItem, Me.ToolStripSeparator4, Me.バージョン情報ToolStripMenuItem})
         Me.ToolStripSplitButton1.Image = CType(resources.GetObject("ToolStripSplitButton1.Image"), System.Drawing.Image)
         Me.ToolStripSplitButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripSplitButton1.Name = "ToolStripSplitButton1"
@@ -752,22 +752,22 @@ Partial Class N4Main
         Me.ヘルプToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.ヘルプToolStripMenuItem.Text = "GCHN４LiteのWebヘルプ"
         '
-        'バージョン情報ToolStripMenuItem
+        'サイトToolStripMenuItem
         '
-        Me.バージョン情報ToolStripMenuItem.Name = "バージョン情報ToolStripMenuItem"
-        Me.バージョン情報ToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
-        Me.バージョン情報ToolStripMenuItem.Text = "AiMiSサイト"
+        Me.サイトToolStripMenuItem.Name = "サイトToolStripMenuItem"
+        Me.サイトToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.サイトToolStripMenuItem.Text = "AiMiSサイト"
         '
         'ToolStripSeparator4
         '
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.ToolStripSeparator4.Size = New System.Drawing.Size(186, 6)
         '
-        'バージョン情報ToolStripMenuItem1
+        'バージョン情報ToolStripMenuItem
         '
-        Me.バージョン情報ToolStripMenuItem1.Name = "バージョン情報ToolStripMenuItem1"
-        Me.バージョン情報ToolStripMenuItem1.Size = New System.Drawing.Size(189, 22)
-        Me.バージョン情報ToolStripMenuItem1.Text = "バージョン情報"
+        Me.バージョン情報ToolStripMenuItem.Name = "バージョン情報ToolStripMenuItem"
+        Me.バージョン情報ToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.バージョン情報ToolStripMenuItem.Text = "バージョン情報"
         '
         'DataGridView8
         '

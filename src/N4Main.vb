@@ -226,7 +226,7 @@ Public Class N4Main
         Me.Close()
     End Sub
 
-    Private Sub バージョン情報ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem1.Click
+    Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
         MessageBox.Show(Me, "Version " & My.Application.Info.Version.ToString(), Me.Text)
     End Sub
 

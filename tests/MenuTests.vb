@@ -54,7 +54,7 @@ Public Class MenuTests
         Using form As New TELVELIX.N4Main
             form.Show()
             Dim shown As String = ""
-            ClickWithModal(form, form.バージョン情報ToolStripMenuItem1,
+            ClickWithModal(form, form.バージョン情報ToolStripMenuItem,
                            Sub(box)
                                'Mono's message box draws its text itself and keeps it in a field
                                shown = box.Text & " " & String.Join(" ", box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box))))
